@@ -98,9 +98,9 @@ Partial Public Class Main
         'Indexing service
         Dim IndexingService As Object
         ' A service's Start value gives its start mode: 0 boot, 1 system, 2 automatic, 3
-        ' manual, 4 disabled. Here 4, disabled, is expected.
+        ' manual, 4 disabled. Here 3, manual, is expected, as in the service part below.
         IndexingService = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\CiSvc", "Start", Nothing)
-        If (IndexingService = "4") = False Then
+        If (IndexingService = "3") = False Then
             ErroriRegistro = ErroriRegistro + 1
             RegistryErrors.TextBoxInformation.Text = RegistryErrors.TextBoxInformation.Text & vbNewLine & vbNewLine & "Indexing: " & vbNewLine & "It needs to be fixed"
         Else
@@ -220,9 +220,9 @@ Partial Public Class Main
             ' Service mismatches go to errori, which is kept apart from the registry count
             ' shown in the label.
             errori = errori + 1
-            RegistryErrors.TextBoxInformation.Text = RegistryErrors.TextBoxInformation.Text & vbNewLine & vbNewLine & "Migrate proxy: " & vbNewLine & "It needs to be fixed"
+            RegistryErrors.TextBoxInformation.Text = RegistryErrors.TextBoxInformation.Text & vbNewLine & vbNewLine & "Abiosdsk service: " & vbNewLine & "It needs to be fixed"
         Else
-            RegistryErrors.TextBoxInformation.Text = RegistryErrors.TextBoxInformation.Text & vbNewLine & vbNewLine & "Migrate proxy: " & vbNewLine & "It doesn't need to be fixed"
+            RegistryErrors.TextBoxInformation.Text = RegistryErrors.TextBoxInformation.Text & vbNewLine & vbNewLine & "Abiosdsk service: " & vbNewLine & "It doesn't need to be fixed"
         End If
 
         'abp480n5

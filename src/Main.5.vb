@@ -530,11 +530,6 @@ Partial Public Class Main
             errori += 1
         End If
 
-        Dim valAspnetState2 As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\aspnet_state", "Start", Nothing)
-        If valAspnetState2 = "3" = False Then
-            errori += 1
-        End If
-
         Dim valWinmgmt As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\winmgmt", "Start", Nothing)
         If valWinmgmt = "2" = False Then
             errori += 1

@@ -3,8 +3,8 @@ Partial Public Class Main
 
     Private Sub AfterScan()
         On Error Resume Next
-        ' Only errori picks the button; registry errors alone still give "Close".
-        If errori = 0 Then
+        ' Both counts pick the button, so registry errors alone still give "Repair".
+        If errori + ErroriRegistro = 0 Then
             LabelServices.Text = CStr(errori + ErroriRegistro) & " error(s) found!"
             MsgBox("Total error(s) found: " & errori, MsgBoxStyle.Information, "Correction Done!")
             ButtonMain.Text = "Close"

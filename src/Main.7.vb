@@ -1302,7 +1302,7 @@ Partial Public Class Main
             ' read happens after the Spooler write earlier in the list, so it sees that result
             ' when that write succeeded.
             Dim spooler1 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Spooler", "Start", Nothing)
-            If Not spooler1 = "3" Then
+            If Not spooler1 = "4" Then
                 ' Counted in errori like the service list above, so it is not reflected in the
                 ' label either.
                 errori = errori + 1
@@ -1311,7 +1311,7 @@ Partial Public Class Main
         Else
             ' With the option unchecked, the Spooler key is written with 2, the automatic code.
             Dim spooler2 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Spooler", "Start", Nothing)
-            If Not spooler2 = "3" Then
+            If Not spooler2 = "2" Then
                 errori = errori + 1
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Spooler", "Start", 2)
             End If
@@ -1319,6 +1319,546 @@ Partial Public Class Main
 
         ' Reached on every call. Resume Next stops any failed read or write from ending the method
         ' early, so this runs once every step above has been attempted.
+        AfterClean()
+    End Sub
+
+    ''' <summary>
+    ''' Brings every setting that ScanTopPerformance checks to that scan's target, in the same order
+    ''' and with the same counters, rewriting only the values that differ.
+    ''' </summary>
+    Private Sub CleanTopPerformance()
+        On Error Resume Next
+        Dim prefetch = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management\PrefetchParameters", "EnablePrefetcher", Nothing)
+        If Not prefetch = "3" Then
+            ErroriRegistro += 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management\PrefetchParameters", "EnablePrefetcher", 3)
+        End If
+        Dim defrag = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Dfrg\BootOptimizeFunction", "Enable", Nothing)
+        If Not defrag = "Y" Then
+            ErroriRegistro += 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Dfrg\BootOptimizeFunction", "Enable", "Y")
+        End If
+        Dim dll = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer", "AlwaysUnloadDll", Nothing)
+        If Not dll = "4" Then
+            ErroriRegistro += 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer", "AlwaysUnloadDll", 4)
+        End If
+        If Settings.CheckBoxAero.Checked Then
+            Dim indexing = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\CiSvc", "Start", Nothing)
+            If Not indexing = "4" Then
+                ErroriRegistro += 1
+                My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\CiSvc", "Start", 4)
+            End If
+        End If
+        Dim crash = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\CrashControl", "AutoReboot", Nothing)
+        If Not crash = "0" Then
+            ErroriRegistro += 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\CrashControl", "AutoReboot", 0)
+        End If
+        Dim access = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem", "NtfsDisableLastAccessUpdate", Nothing)
+        If Not access = "1" Then
+            ErroriRegistro += 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem", "NtfsDisableLastAccessUpdate", 1)
+        End If
+        Dim shutdown = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "AutoEndTasks", Nothing)
+        If Not shutdown = "1" Then
+            ErroriRegistro += 1
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "AutoEndTasks", 1)
+        End If
+        Dim shutdkill = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "MenuShowDelay", Nothing)
+        If Not shutdkill = "1" Then
+            ErroriRegistro += 1
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "MenuShowDelay", 1)
+        End If
+        Dim priorityhd = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\PriorityControl", "IRQ8Priority", Nothing)
+        If Not priorityhd = "1" Then
+            ErroriRegistro += 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\PriorityControl", "IRQ8Priority", 1)
+        End If
+        Dim mft = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\FileSystem", "NtfsMftZoneReservation", Nothing)
+        If Not mft = "1" Then
+            ErroriRegistro += 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\FileSystem", "NtfsMftZoneReservation", 1)
+        End If
+        Dim udma = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\Class\{4D36E96A-E325-11CE-BFC1-08002BE10318}\0000", "EnableUDMA66", Nothing)
+        If Not udma = "1" Then
+            ErroriRegistro += 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\Class\{4D36E96A-E325-11CE-BFC1-08002BE10318}\0000", "EnableUDMA66", 1)
+        End If
+        Dim iopagelimit = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "IoPageLockLimit", Nothing)
+        If Not iopagelimit = (My.Computer.Info.TotalPhysicalMemory / 2) Then
+            ErroriRegistro += 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "IoPageLockLimit", My.Computer.Info.TotalPhysicalMemory / 2)
+        End If
+        Dim pagefile = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\SessionManager\MemoryManagement", "Pagingfiles", Nothing)
+        If (My.Computer.Info.TotalPhysicalMemory / (1024 * 1024 * 1024)) > 2 Then
+            If Not pagefile = "C:\pagefile.sys 2047 2047" Then
+                ErroriRegistro += 1
+                My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\SessionManager\MemoryManagement", "Pagingfiles", "C:\pagefile.sys 2047 2047")
+            End If
+        Else
+            If Not pagefile = (My.Computer.Info.TotalPhysicalMemory + My.Computer.Info.TotalPhysicalMemory / 2) Then
+                ErroriRegistro += 1
+                My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\SessionManager\MemoryManagement", "Pagingfiles", My.Computer.Info.TotalPhysicalMemory + My.Computer.Info.TotalPhysicalMemory / 2)
+            End If
+        End If
+        Dim close1 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "WaitToKillAppTimeout", Nothing)
+        If Not close1 = "1000" Then
+            ErroriRegistro += 1
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "WaitToKillAppTimeout", 1000)
+        End If
+        Dim waitk = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "HungAppTimeout", Nothing)
+        If Not waitk = "1000" Then
+            ErroriRegistro += 1
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "HungAppTimeout", 1000)
+        End If
+        Dim waitkillsvc = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control", "WaitToKillServiceTimeout", Nothing)
+        If Not waitkillsvc = "1000" Then
+            ErroriRegistro += 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control", "WaitToKillServiceTimeout", 1000)
+        End If
+        Dim ntfsmemory = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem Management", "", Nothing)
+        If Not ntfsmemory = "1" Then
+            ErroriRegistro += 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem Management", "", 1)
+        End If
+        Dim foregroundtime = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "ForegroundLockTimeout", Nothing)
+        If Not foregroundtime = "0" Then
+            ErroriRegistro += 1
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "ForegroundLockTimeout", 0)
+        End If
+        Dim ientals = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Internet Settings", "MigrateProxy", Nothing)
+        If Not ientals = "10" Then
+            ErroriRegistro += 1
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Internet Settings", "MigrateProxy", 10)
+        End If
+        LabelRegisrtySettings.Text = ErroriRegistro & " error(s) corrected!"
+        Dim wscsvc = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\wscsvc", "Start", Nothing)
+        If Not wscsvc = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\wscsvc", "Start", 4)
+        End If
+        Dim dnscache = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Dnscache", "Start", Nothing)
+        If Not dnscache = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Dnscache", "Start", 3)
+        End If
+        Dim cscservice = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\CscService", "Start", Nothing)
+        If Not cscservice = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\CscService", "Start", 3)
+        End If
+        Dim uxsms = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\UxSms", "Start", Nothing)
+        If Not uxsms = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\UxSms", "Start", 3)
+        End If
+        Dim iphlpsvc = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\iphlpsvc", "Start", Nothing)
+        If Not iphlpsvc = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\iphlpsvc", "Start", 3)
+        End If
+        Dim lmhosts = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\LmHosts", "Start", Nothing)
+        If Not lmhosts = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\LmHosts", "Start", 4)
+        End If
+        Dim trkwks = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\TrkWks", "Start", Nothing)
+        If Not trkwks = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\TrkWks", "Start", 3)
+        End If
+        Dim fdrespub = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\FDResPub", "Start", Nothing)
+        If Not fdrespub = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\FDResPub", "Start", 3)
+        End If
+        Dim remoteaccess = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\RemoteAccess", "Start", Nothing)
+        If Not remoteaccess = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\RemoteAccess", "Start", 4)
+        End If
+        Dim fontcache = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\FontCache", "Start", Nothing)
+        If Not fontcache = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\FontCache", "Start", 3)
+        End If
+        Dim dps = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\DPS", "Start", Nothing)
+        If Not dps = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\DPS", "Start", 3)
+        End If
+        Dim nettcpportsharing = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\NetTcpPortSharing", "Start", Nothing)
+        If Not nettcpportsharing = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\NetTcpPortSharing", "Start", 3)
+        End If
+        Dim netlogon = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\netlogon", "Start", Nothing)
+        If Not netlogon = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\netlogon", "Start", 3)
+        End If
+        Dim seclogon = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\seclogon", "Start", Nothing)
+        If Not seclogon = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\seclogon", "Start", 4)
+        End If
+        Dim stisvc = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\stisvc", "Start", Nothing)
+        If Not stisvc = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\stisvc", "Start", 3)
+        End If
+        Dim napagent = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\napagent", "Start", Nothing)
+        If Not napagent = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\napagent", "Start", 3)
+        End If
+        Dim wuauserv = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\wuauserv", "Start", Nothing)
+        If Not wuauserv = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\wuauserv", "Start", 4)
+        End If
+        Dim comsysapp = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\COMSysApp", "Start", Nothing)
+        If Not comsysapp = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\COMSysApp", "Start", 3)
+        End If
+        Dim ntmssvc = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\NtmsSvc", "Start", Nothing)
+        If Not ntmssvc = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\NtmsSvc", "Start", 3)
+        End If
+        Dim protectedstorage = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\ProtectedStorage", "Start", Nothing)
+        If Not protectedstorage = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\ProtectedStorage", "Start", 3)
+        End If
+        Dim audiosrv = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\AudioSrv", "Start", Nothing)
+        If Not audiosrv = "2" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\AudioSrv", "Start", 2)
+        End If
+        Dim rasauto = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\RasAuto", "Start", Nothing)
+        If Not rasauto = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\RasAuto", "Start", 3)
+        End If
+        Dim alerter = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Alerter", "Start", Nothing)
+        If Not alerter = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Alerter", "Start", 4)
+        End If
+        Dim sysmonlog = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\sysmonlog", "Start", Nothing)
+        If Not sysmonlog = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\sysmonlog", "Start", 4)
+        End If
+        Dim sysmolog = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\SysmoLog", "Start", Nothing)
+        If Not sysmolog = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\SysmoLog", "Start", 3)
+        End If
+        Dim browser = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Browser", "Start", Nothing)
+        If Not browser = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Browser", "Start", 3)
+        End If
+        Dim dhcp = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Dhcp", "Start", Nothing)
+        If Not dhcp = "2" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Dhcp", "Start", 2)
+        End If
+        Dim clipsrv = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\ClipSrv", "Start", Nothing)
+        If Not clipsrv = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\ClipSrv", "Start", 4)
+        End If
+        Dim fastuserswitching = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\FastUserSwitchingCompatibility", "Start", Nothing)
+        If Not fastuserswitching = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\FastUserSwitchingCompatibility", "Start", 4)
+        End If
+        Dim mnmsrvc = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\mnmsrvc", "Start", Nothing)
+        If Not mnmsrvc = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\mnmsrvc", "Start", 3)
+        End If
+        Dim dot3svc = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Dot3svc", "Start", Nothing)
+        If Not dot3svc = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Dot3svc", "Start", 3)
+        End If
+        Dim rasman = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\RasMan", "Start", Nothing)
+        If Not rasman = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\RasMan", "Start", 3)
+        End If
+        Dim netman = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Netman", "Start", Nothing)
+        If Not netman = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Netman", "Start", 3)
+        End If
+        Dim vss = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\VSS", "Start", Nothing)
+        If Not vss = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\VSS", "Start", 3)
+        End If
+        Dim netdde = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\NetDDE", "Start", Nothing)
+        If Not netdde = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\NetDDE", "Start", 4)
+        End If
+        Dim netddedsdm = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\NetDDEdsdm", "Start", Nothing)
+        If Not netddedsdm = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\NetDDEdsdm", "Start", 4)
+        End If
+        Dim msdtc = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\MSDTC", "Start", Nothing)
+        If Not msdtc = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\MSDTC", "Start", 3)
+        End If
+        Dim appmgmt = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\AppMgmt", "Start", Nothing)
+        If Not appmgmt = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\AppMgmt", "Start", 3)
+        End If
+        Dim dmserver = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\dmserver", "Start", Nothing)
+        If Not dmserver = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\dmserver", "Start", 3)
+        End If
+        Dim rdsessmgr = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\RDSessMgr", "Start", Nothing)
+        If Not rdsessmgr = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\RDSessMgr", "Start", 4)
+        End If
+        Dim ups = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\UPS", "Start", Nothing)
+        If Not ups = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\UPS", "Start", 3)
+        End If
+        Dim helpsvc = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\helpsvc", "Start", Nothing)
+        If Not helpsvc = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\helpsvc", "Start", 3)
+        End If
+        Dim hidserv = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\HidServ", "Start", Nothing)
+        If Not hidserv = "2" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\HidServ", "Start", 2)
+        End If
+        Dim upnphost = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\upnphost", "Start", Nothing)
+        If Not upnphost = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\upnphost", "Start", 4)
+        End If
+        Dim messenger = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Messenger", "Start", Nothing)
+        If Not messenger = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Messenger", "Start", 4)
+        End If
+        Dim swprv = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Swprv", "Start", Nothing)
+        If Not swprv = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Swprv", "Start", 3)
+        End If
+        Dim nla = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Nla", "Start", Nothing)
+        If Not nla = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Nla", "Start", 3)
+        End If
+        Dim sens = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\SENS", "Start", Nothing)
+        If Not sens = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\SENS", "Start", 4)
+        End If
+        Dim w32time = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\W32Time", "Start", Nothing)
+        If Not w32time = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\W32Time", "Start", 4)
+        End If
+        Dim ntlmssp = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\NtLmSsp", "Start", Nothing)
+        If Not ntlmssp = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\NtLmSsp", "Start", 4)
+        End If
+        Dim rsvp = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\RSVP", "Start", Nothing)
+        If Not rsvp = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\RSVP", "Start", 3)
+        End If
+        Dim shellhwdetection = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\ShellHWDetection", "Start", Nothing)
+        If Not shellhwdetection = "2" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\ShellHWDetection", "Start", 2)
+        End If
+        Dim rpclocator = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\RpcLocator", "Start", Nothing)
+        If Not rpclocator = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\RpcLocator", "Start", 3)
+        End If
+        Dim wmiapsrv = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\WmiApSrv", "Start", Nothing)
+        If Not wmiapsrv = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\WmiApSrv", "Start", 3)
+        End If
+        Dim lanmanserver = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Lanmanserver", "Start", Nothing)
+        If Not lanmanserver = "2" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Lanmanserver", "Start", 2)
+        End If
+        Dim cryptsvc = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\CryptSvc", "Start", Nothing)
+        If Not cryptsvc = "2" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\CryptSvc", "Start", 2)
+        End If
+        Dim policyagent = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\PolicyAgent", "Start", Nothing)
+        If Not policyagent = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\PolicyAgent", "Start", 4)
+        End If
+        Dim termservice = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\TermService", "Start", Nothing)
+        If Not termservice = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\TermService", "Start", 3)
+        End If
+        Dim dmadmin = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\dmadmin", "Start", Nothing)
+        If Not dmadmin = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\dmadmin", "Start", 3)
+        End If
+        Dim imapiservice = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\ImapiService", "Start", Nothing)
+        If Not imapiservice = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\ImapiService", "Start", 3)
+        End If
+        Dim wmpnetworksvc = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\WMPNetworkSvc", "Start", Nothing)
+        If Not wmpnetworksvc = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\WMPNetworkSvc", "Start", 3)
+        End If
+        Dim ssdpsrv = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\SSDPSRV", "Start", Nothing)
+        If Not ssdpsrv = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\SSDPSRV", "Start", 4)
+        End If
+        Dim ersvc = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\ERSvc", "Start", Nothing)
+        If Not ersvc = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\ERSvc", "Start", 4)
+        End If
+        Dim eaphost = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\EapHost", "Start", Nothing)
+        If Not eaphost = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\EapHost", "Start", 3)
+        End If
+        Dim alg = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\ALG", "Start", Nothing)
+        If Not alg = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\ALG", "Start", 3)
+        End If
+        Dim hkmsvc = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\hkmsvc", "Start", Nothing)
+        If Not hkmsvc = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\hkmsvc", "Start", 3)
+        End If
+        Dim wmdmpmsn = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\WmdmPmSN", "Start", Nothing)
+        If Not wmdmpmsn = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\WmdmPmSN", "Start", 3)
+        End If
+        Dim xmlprov = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\xmlprov", "Start", Nothing)
+        If Not xmlprov = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\xmlprov", "Start", 3)
+        End If
+        Dim srservice = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\srservice", "Start", Nothing)
+        If Not srservice = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\srservice", "Start", 4)
+        End If
+        Dim aspnetstate = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\aspnet_state", "Start", Nothing)
+        If Not aspnetstate = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\aspnet_state", "Start", 3)
+        End If
+        Dim bits = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\BITS", "Start", Nothing)
+        If Not bits = "2" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\BITS", "Start", 2)
+        End If
+        Dim spooler = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\spooler", "Start", Nothing)
+        If Not spooler = "2" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\spooler", "Start", 2)
+        End If
+        Dim telnet = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\telnet", "Start", Nothing)
+        If Not telnet = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\telnet", "Start", 4)
+        End If
+        Dim eventsystem = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\EventSystem", "Start", Nothing)
+        If Not eventsystem = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\EventSystem", "Start", 3)
+        End If
+        Dim scardsvr = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\SCardSvr", "Start", Nothing)
+        If Not scardsvr = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\SCardSvr", "Start", 3)
+        End If
+        Dim winmgmt = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\winmgmt", "Start", Nothing)
+        If Not winmgmt = "2" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\winmgmt", "Start", 2)
+        End If
+        Dim tapisrv = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\TapiSrv", "Start", Nothing)
+        If Not tapisrv = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\TapiSrv", "Start", 3)
+        End If
+        Dim themes = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Themes", "Start", Nothing)
+        If Not themes = "2" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Themes", "Start", 2)
+        End If
+        Dim schedule = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Schedule", "Start", Nothing)
+        If Not schedule = "2" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Schedule", "Start", 2)
+        End If
+        Dim webclient = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\WebClient", "Start", Nothing)
+        If Not webclient = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\WebClient", "Start", 4)
+        End If
+        Dim idsvc = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\idsvc", "Start", Nothing)
+        If Not idsvc = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\idsvc", "Start", 3)
+        End If
+        Dim sharedaccess = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\SharedAccess", "Start", Nothing)
+        If Not sharedaccess = "4" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\SharedAccess", "Start", 4)
+        End If
+        Dim msiserver = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\MSIServer", "Start", Nothing)
+        If Not msiserver = "3" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\MSIServer", "Start", 3)
+        End If
+        Dim lanmanworkstation = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\lanmanworkstation", "Start", Nothing)
+        If Not lanmanworkstation = "2" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\lanmanworkstation", "Start", 2)
+        End If
+        Dim wzcsvc = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\WZCSVC", "Start", Nothing)
+        If Not wzcsvc = "2" Then
+            errori = errori + 1
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\WZCSVC", "Start", 2)
+        End If
+
         AfterClean()
     End Sub
 #End Region

@@ -51,10 +51,12 @@ Partial Public Class Main
 
     Private Sub Label8_Click(sender As Object, e As EventArgs) Handles LabelRegisrtySettings.Click
         On Error Resume Next
+        RegistryErrors.Show()
     End Sub
 
     Private Sub Label9_Click(sender As Object, e As EventArgs) Handles LabelServices.Click
         On Error Resume Next
+        RegistryErrors.Show()
     End Sub
     Private Sub Usage_Tick(sender As Object, e As EventArgs) Handles Usage.Tick
         On Error Resume Next

@@ -1,0 +1,34 @@
+Public Class MainTests
+
+    <Fact>
+    Public Sub ProcessesListsTheRunningProcessesWhileMainWaits()
+        Run(Sub()
+                Forms.Main.Show()
+                Click(Forms.Main.LabelProcessesInMemory)
+                Assert.True(Forms.Processes.Visible)
+                Assert.False(Forms.Main.Enabled)
+                Forms.Processes.ButtonRefresh.PerformClick()
+                Dim Names As New List(Of String)
+                For Each Row As ListViewItem In Forms.Processes.ListViewProcesses.Items
+                    Names.Add(Row.Text)
+                Next
+                Assert.Contains(Diagnostics.Process.GetCurrentProcess().ProcessName, Names)
+                Assert.Equal(5, Forms.Processes.ListViewProcesses.Items(0).SubItems.Count)
+                Assert.Equal(Names.Count & " processes", Forms.Main.LabelProcessesInMemory.Text)
+                Click(Forms.Processes.PictureBoxClose)
+                Assert.False(Forms.Processes.Visible)
+                Assert.True(Forms.Main.Enabled)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheAlarmOpensFromItsCaller()
+        Run(Sub()
+                Forms.Main.Show()
+                Click(Forms.Main.ButtonTest)
+                Assert.True(Forms.Attention.Visible)
+                Click(Forms.Attention.PictureBoxClose)
+                Assert.False(Forms.Attention.Visible)
+            End Sub)
+    End Sub
+End Class

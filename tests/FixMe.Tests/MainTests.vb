@@ -22,6 +22,21 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub CloseHidesMainToTheTrayWhoseCloseEndsIt()
+        Run(Sub()
+                Dim Shown As Main = Forms.Main
+                Shown.Show()
+                Click(Shown.PictureBoxClose)
+                Assert.False(Shown.Visible)
+                Assert.True(Shown.IconTray.Visible)
+                Shown.OpenToolStripMenuItem.PerformClick()
+                Assert.True(Shown.Visible)
+                Shown.CloseToolStripMenuItem.PerformClick()
+                Assert.True(Shown.IsDisposed)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheAlarmOpensFromItsCaller()
         Run(Sub()
                 Forms.Main.Show()

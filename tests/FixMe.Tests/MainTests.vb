@@ -37,6 +37,26 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub TheGaugesFollowTheUsageTimer()
+        Run(Sub()
+                Dim Shown As Main = Forms.Main
+                Shown.Show()
+                Dim Until As Date = Now.AddSeconds(5)
+                Do While Shown.LabelCPUTempPerc.Text = "00%" AndAlso Now < Until
+                    Application.DoEvents()
+                Loop
+                Assert.Equal(Shown.VerProgressBarRam.Value & "%", Shown.LabelRamPerc.Text)
+                Assert.Equal(Shown.VerProgressBarCPU1.Value & "%", Shown.LabelCPU1Perc.Text)
+                Assert.Equal(Shown.VerProgressBarCPUTemp.Value & "°", Shown.LabelCPUTempPerc.Text)
+                Shown.VerProgressBarRam.Value = 50
+                Dim Drawn As New Bitmap(Shown.VerProgressBarRam.Width, Shown.VerProgressBarRam.Height)
+                Shown.VerProgressBarRam.DrawToBitmap(Drawn, New Rectangle(Point.Empty, Drawn.Size))
+                Assert.Equal(Color.WhiteSmoke.ToArgb(), Drawn.GetPixel(5, Drawn.Height * 3 \ 4).ToArgb())
+                Assert.Equal(Shown.VerProgressBarRam.BackColor.ToArgb(), Drawn.GetPixel(5, Drawn.Height \ 4).ToArgb())
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheAlarmOpensFromItsCaller()
         Run(Sub()
                 Forms.Main.Show()

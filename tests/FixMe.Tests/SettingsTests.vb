@@ -37,7 +37,7 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub InstallPortableSetsTheSplash()
+    Public Sub TheBoxesSetTheSplashAndTheTemperatureLimit()
         Run(Sub()
                 Forms.Settings.Show()
                 Assert.True(Forms.Settings.CheckBoxInstallPortable.Checked)
@@ -45,6 +45,10 @@ Public Class SettingsTests
                 Assert.Equal("Off", Saved.Splash)
                 Forms.Settings.CheckBoxInstallPortable.Checked = True
                 Assert.Equal("On", Saved.Splash)
+                Forms.Settings.CheckBoxPromptTemperature.Checked = False
+                Assert.False(Forms.Settings.ComboBoxTemperature.Enabled)
+                Forms.Settings.CheckBoxPromptTemperature.Checked = True
+                Assert.True(Forms.Settings.ComboBoxTemperature.Enabled)
             End Sub)
     End Sub
 

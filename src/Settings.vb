@@ -3,10 +3,10 @@ Imports System.Net
 
 Public Class Settings
     'Dim
-    Dim request As HttpWebRequest = HttpWebRequest.Create("http://updates.example/FixMe/LastVersion.txt")
-    Dim response As HttpWebResponse = request.GetResponse
-    Dim ls As StreamReader = New StreamReader(response.GetResponseStream)
-    Dim version As String = ls.ReadToEnd
+    Dim request As HttpWebRequest
+    Dim response As HttpWebResponse
+    Dim ls As StreamReader
+    Dim version As String
 
     'Panel
     Dim NewPoint As New Point
@@ -37,11 +37,22 @@ Public Class Settings
 
     Private Sub ButtonUpdates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUpdates.Click
         On Error Resume Next
+        ' Asked only here, so the window opens without the update server.
+        request = HttpWebRequest.Create("http://updates.example/FixMe/LastVersion.txt")
+        response = request.GetResponse
+        If Err.Number <> 0 Then
+            MsgBox(Err.Description, MsgBoxStyle.Critical, "Update check failed!")
+            Exit Sub
+        End If
+        ls = New StreamReader(response.GetResponseStream)
+        version = ls.ReadToEnd
+        ls.Close()
         If version.Contains(LabelVersion.Text) = False Then
             MsgBox("A new version is available, FixMe! will download it automatically on your desktop!", MsgBoxStyle.Information, "New version available!")
             My.Computer.Network.DownloadFile _
             ("http://updates.example/FixMe/FixMe.zip", _
              My.Computer.FileSystem.SpecialDirectories.Desktop & "\FixMe!.zip")
+            If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "Download failed!")
         Else
             MsgBox("You are running the last version of FixMe!", MsgBoxStyle.Information, "No updates available!")
         End If

@@ -71,6 +71,21 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub WithoutTheUpdateServerTheSettingsOpenAndTheCheckSaysItFailed()
+        Dim Proxy As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
+        Try
+            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:9")
+            Run(Sub()
+                    Forms.Settings.Show()
+                    Dim Message As String = Answering(Sub() Forms.Settings.ButtonUpdates.PerformClick()).Single()
+                    Assert.DoesNotContain("version", Message)
+                End Sub)
+        Finally
+            Net.WebRequest.DefaultWebProxy = Proxy
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub UpdateCheckOnTheSameVersionSaysSo()
         Run(Sub()
                 Forms.Settings.Show()

@@ -13,9 +13,6 @@ Friend Module Ui
     Private ReadOnly Owner As Control = StartLoop()
 
     Private Function StartLoop() As Control
-        ' Every Settings form keeps its update check's response open, and Mono then holds that
-        ' connection; the tests make a new Settings form each time, many more than the default two.
-        Net.ServicePointManager.DefaultConnectionLimit = 1000
         Dim Ready As New ManualResetEvent(False)
         Dim Created As Control = Nothing
         Dim UiThread As New Thread(Sub()

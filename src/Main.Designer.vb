@@ -373,20 +373,20 @@ Partial Class Main
         '
         'CPU1Counter
         '
-        Me.CPU1Counter.CategoryName = "Processore"
-        Me.CPU1Counter.CounterName = "% Tempo processore"
+        Me.CPU1Counter.CategoryName = "Processor"
+        Me.CPU1Counter.CounterName = "% Processor Time"
         Me.CPU1Counter.InstanceName = "0"
         '
         'CPU2Counter
         '
-        Me.CPU2Counter.CategoryName = "Processore"
-        Me.CPU2Counter.CounterName = "% Tempo processore"
+        Me.CPU2Counter.CategoryName = "Processor"
+        Me.CPU2Counter.CounterName = "% Processor Time"
         Me.CPU2Counter.InstanceName = "1"
         '
         'RAMCounter
         '
-        Me.RAMCounter.CategoryName = "Memoria"
-        Me.RAMCounter.CounterName = "% Byte vincolati in uso"
+        Me.RAMCounter.CategoryName = "Memory"
+        Me.RAMCounter.CounterName = "% Committed Bytes In Use"
         '
         'LabelOSArchitectureNone
         '

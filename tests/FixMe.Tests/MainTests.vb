@@ -48,6 +48,7 @@ Public Class MainTests
                 Assert.Equal(Shown.VerProgressBarRam.Value & "%", Shown.LabelRamPerc.Text)
                 Assert.Equal(Shown.VerProgressBarCPU1.Value & "%", Shown.LabelCPU1Perc.Text)
                 Assert.Equal(Shown.VerProgressBarCPUTemp.Value & "°", Shown.LabelCPUTempPerc.Text)
+                Assert.True(Diagnostics.PerformanceCounterCategory.Exists(Shown.CPU1Counter.CategoryName))
                 Shown.VerProgressBarRam.Value = 50
                 Dim Drawn As New Bitmap(Shown.VerProgressBarRam.Width, Shown.VerProgressBarRam.Height)
                 Shown.VerProgressBarRam.DrawToBitmap(Drawn, New Rectangle(Point.Empty, Drawn.Size))

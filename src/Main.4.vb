@@ -156,7 +156,7 @@ Partial Public Class Main
 
         'Paging files
         Dim Pagingfiles As Object
-        Pagingfiles = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\SessionManager\MemoryManagement", "Pagingfiles", Nothing)
+        Pagingfiles = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\Session Manager\Memory Management", "Pagingfiles", Nothing)
         ' The expected value is three entries joined by vbNewLine. Each entry is a path
         ' followed by an initial and a maximum size in megabytes (3000 and 4000). The whole
         ' string has to match, so the order of the entries matters too.
@@ -180,8 +180,9 @@ Partial Public Class Main
 
         'ForegroundLockTimeout 
         Dim ForegroundLockTimeout As Object
+        ' The value is in milliseconds, so 200000 (hex 30d40) is 200 seconds.
         ForegroundLockTimeout = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "ForegroundLockTimeout", Nothing)
-        If (ForegroundLockTimeout = "30d40") = False Then
+        If (ForegroundLockTimeout = "200000") = False Then
             ErroriRegistro = ErroriRegistro + 1
             RegistryErrors.TextBoxInformation.Text = RegistryErrors.TextBoxInformation.Text & vbNewLine & vbNewLine & "Foreground lock timeout: " & vbNewLine & "It needs to be fixed"
         Else

@@ -91,7 +91,7 @@ Partial Public Class Main
             ErroriRegistro += 1
         End If
 
-        Dim valPageFile As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\SessionManager\MemoryManagement", "Pagingfiles", Nothing)
+        Dim valPageFile As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\Session Manager\Memory Management", "Pagingfiles", Nothing)
         ' Dividing by 1024 * 1024 * 1024 (1073741824) converts bytes to GiB as a Double. Exactly 2
         ' GiB gives 2.0, which is not greater than 2, so it takes the Else branch. 3 GiB gives 3.0
         ' and expects the fixed entry.
@@ -126,8 +126,7 @@ Partial Public Class Main
             ErroriRegistro += 1
         End If
 
-        ' An empty value name reads the key's default (unnamed) value rather than a named entry.
-        Dim valNTFSMemory As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem Management", "", Nothing)
+        Dim valNTFSMemory As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem", "NtfsMemoryUsage", Nothing)
         If valNTFSMemory = "1" = False Then
             ErroriRegistro += 1
         End If

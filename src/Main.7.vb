@@ -99,7 +99,7 @@ Partial Public Class Main
             ErroriRegistro += 1
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "MenuShowDelay", "400")
         End If
-        Dim pagefiles = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\SessionManager\MemoryManagement", "Pagingfiles", Nothing)
+        Dim pagefiles = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\Session Manager\Memory Management", "Pagingfiles", Nothing)
         ' The expected value is three lines joined with vbNewLine, a carriage return plus line
         ' feed. Any other separator, spacing or letter case in the stored text counts as a
         ' difference.
@@ -107,7 +107,7 @@ Partial Public Class Main
             ErroriRegistro += 1
             ' The three lines are passed as one String, so SetValue stores them as a single REG_SZ
             ' value holding the line breaks.
-            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\SessionManager\MemoryManagement", "Pagingfiles", "c:\pagefile1\pagefile.sys 3000 4000" & vbNewLine & "c:\pagefile2\pagefile.sys 3000 4000" & vbNewLine & "c:\pagefile3\Pagefile.sys 3000 4000")
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\Session Manager\Memory Management", "Pagingfiles", "c:\pagefile1\pagefile.sys 3000 4000" & vbNewLine & "c:\pagefile2\pagefile.sys 3000 4000" & vbNewLine & "c:\pagefile3\Pagefile.sys 3000 4000")
         End If
         Dim hungtimeout = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "HungAppTimeout", Nothing)
         If Not hungtimeout = "5000" Then
@@ -115,11 +115,10 @@ Partial Public Class Main
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "HungAppTimeout", "5000")
         End If
         Dim foregroundtimeout = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "ForegroundLockTimeout", Nothing)
-        ' Kept and written as the literal text "30d40", exactly as given.
-        If Not foregroundtimeout = "30d40" Then
+        ' 200000 milliseconds (hex 30d40), written as a number, a DWORD like the system's own value.
+        If Not foregroundtimeout = "200000" Then
             ErroriRegistro += 1
-            ' The quoted literal makes SetValue store a string value.
-            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "ForegroundLockTimeout", "30d40")
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "ForegroundLockTimeout", 200000)
         End If
         Dim proxy = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Internet Settings", "MigrateProxy", Nothing)
         ' This is the last setting counted in ErroriRegistro. The service section below uses the
@@ -1390,16 +1389,16 @@ Partial Public Class Main
             ErroriRegistro += 1
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "IoPageLockLimit", My.Computer.Info.TotalPhysicalMemory / 2)
         End If
-        Dim pagefile = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\SessionManager\MemoryManagement", "Pagingfiles", Nothing)
+        Dim pagefile = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\Session Manager\Memory Management", "Pagingfiles", Nothing)
         If (My.Computer.Info.TotalPhysicalMemory / (1024 * 1024 * 1024)) > 2 Then
             If Not pagefile = "C:\pagefile.sys 2047 2047" Then
                 ErroriRegistro += 1
-                My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\SessionManager\MemoryManagement", "Pagingfiles", "C:\pagefile.sys 2047 2047")
+                My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\Session Manager\Memory Management", "Pagingfiles", "C:\pagefile.sys 2047 2047")
             End If
         Else
             If Not pagefile = (My.Computer.Info.TotalPhysicalMemory + My.Computer.Info.TotalPhysicalMemory / 2) Then
                 ErroriRegistro += 1
-                My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\SessionManager\MemoryManagement", "Pagingfiles", My.Computer.Info.TotalPhysicalMemory + My.Computer.Info.TotalPhysicalMemory / 2)
+                My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\Session Manager\Memory Management", "Pagingfiles", My.Computer.Info.TotalPhysicalMemory + My.Computer.Info.TotalPhysicalMemory / 2)
             End If
         End If
         Dim close1 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "WaitToKillAppTimeout", Nothing)
@@ -1417,10 +1416,10 @@ Partial Public Class Main
             ErroriRegistro += 1
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control", "WaitToKillServiceTimeout", 1000)
         End If
-        Dim ntfsmemory = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem Management", "", Nothing)
+        Dim ntfsmemory = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem", "NtfsMemoryUsage", Nothing)
         If Not ntfsmemory = "1" Then
             ErroriRegistro += 1
-            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem Management", "", 1)
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem", "NtfsMemoryUsage", 1)
         End If
         Dim foregroundtime = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "ForegroundLockTimeout", Nothing)
         If Not foregroundtime = "0" Then

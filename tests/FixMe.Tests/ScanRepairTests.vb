@@ -25,9 +25,15 @@ Public Class ScanRepairTests
         Assert.Equal("Close", Forms.Main.ButtonMain.Text)
     End Sub
 
+    Private Const MemoryManagement As String = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management"
+
     <Fact>
     Public Sub TopPerformanceIsFoundRepairedAndThenClean()
-        Run(Sub() ScanRepairScan("Top Performance"))
+        Run(Sub()
+                ScanRepairScan("Top Performance")
+                Assert.NotNull(Registry.GetValue(MemoryManagement, "Pagingfiles", Nothing))
+                Assert.Equal(1, Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem", "NtfsMemoryUsage", Nothing))
+            End Sub)
     End Sub
 
     <Fact>
@@ -35,6 +41,8 @@ Public Class ScanRepairTests
         Run(Sub()
                 Forms.Settings.CheckBoxPrinter.Checked = False
                 ScanRepairScan("Windows Default")
+                Assert.Equal("c:\pagefile1\pagefile.sys 3000 4000" & vbNewLine & "c:\pagefile2\pagefile.sys 3000 4000" & vbNewLine & "c:\pagefile3\Pagefile.sys 3000 4000", Registry.GetValue(MemoryManagement, "Pagingfiles", Nothing))
+                Assert.Equal(&H30D40, Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "ForegroundLockTimeout", Nothing))
             End Sub)
     End Sub
 

@@ -63,9 +63,10 @@ Public Class FirstScreen
             My.Settings.Theme = "Yellow"
         End If
         ' The file text must equal the version label exactly, so an extra newline or space in the
-        ' file keeps the screen showing.
+        ' file keeps the screen showing. So does a file that cannot be read: Installed stays False.
         If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.ProgramFiles & "\FixMe!\LastVersion.txt") Then
-            If My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.ProgramFiles & "\FixMe!\LastVersion.txt") = Settings.LabelVersion.Text Then
+            Dim Installed As Boolean = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.ProgramFiles & "\FixMe!\LastVersion.txt") = Settings.LabelVersion.Text
+            If Installed Then
                 Main.Show()
                 Me.Close()
             End If
@@ -90,9 +91,11 @@ Public Class FirstScreen
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxPrompt.CheckedChanged
 
         On Error Resume Next
-        ' Unchecking does not set Splash back, so once Off it stays Off.
+        ' Unchecking sets Splash back, so the screen keeps showing.
         If CheckBoxPrompt.Checked = True Then
             My.Settings.Splash = "Off"
+        Else
+            My.Settings.Splash = "On"
         End If
 
     End Sub

@@ -46,6 +46,18 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub UntickingDontAskMeAgainKeepsAsking()
+        Run(Sub()
+                Forms.FirstScreen.Show()
+                Forms.FirstScreen.CheckBoxPrompt.Checked = True
+                Forms.FirstScreen.CheckBoxPrompt.Checked = False
+                Click(Forms.FirstScreen.PictureBoxLaunch)
+                Saved.Reload()
+                Assert.Equal("On", Saved.Splash)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub InstallCopiesTheProgramAndTheNextStartSkipsFirstScreen()
         Dim Folder As String = Microsoft.VisualBasic.FileIO.SpecialDirectories.ProgramFiles & "/FixMe!"
         Try

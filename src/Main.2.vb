@@ -125,7 +125,9 @@ Partial Public Class Main
 
         Dim CPU As String
         ' Only processor 0 is read. Any identifier without "x86" is labelled 64 bit.
-        CPU = LocalMachine.OpenSubKey("Hardware\Description\System\CentralProcessor\0").GetValue("Identifier").ToString
+        Dim CPUKey = LocalMachine.OpenSubKey("Hardware\Description\System\CentralProcessor\0")
+        CPU = CPUKey.GetValue("Identifier").ToString
+        CPUKey.Close()
         If CPU.Contains("x86") Then
 
             LabelOSArchitecture.Text = "32 bit"
@@ -157,7 +159,7 @@ Partial Public Class Main
         ' clears the list before this runs.
         For Each p In Process.GetProcesses(My.Computer.Name)
             ' Reading properties such as StartTime can throw for processes the user cannot open.
-            ' Resume Next skips only that sub-item, so the row is kept with fewer columns.
+            ' Resume Next skips only the text, so that column stays empty and the Id keeps its own.
             On Error Resume Next
             Processes.ListViewProcesses.Items.Add(p.ProcessName)
             ' Converts bytes to KB, rounded and grouped with no decimals. For example, 5242880
@@ -165,8 +167,10 @@ Partial Public Class Main
             Processes.ListViewProcesses.Items(counter).SubItems.Add(FormatNumber(System.Math.Round(p.PrivateMemorySize64 / 1024), 0))
             ' The Responding flag fills the "Working" column.
             Processes.ListViewProcesses.Items(counter).SubItems.Add(p.Responding)
-            Processes.ListViewProcesses.Items(counter).SubItems.Add(p.StartTime.ToString.Trim)
+            Processes.ListViewProcesses.Items(counter).SubItems.Add("")
+            Processes.ListViewProcesses.Items(counter).SubItems(3).Text = p.StartTime.ToString.Trim
             Processes.ListViewProcesses.Items(counter).SubItems.Add(p.Id)
+            p.Dispose()
 
             counter += 1
 

@@ -98,6 +98,8 @@ Partial Public Class Main
             CurrentTemp = ((CurrentTemp - 2732) / 10)
             VerProgressBarCPUTemp.Value = CurrentTemp.ToString()
         Next
+        MOC.Dispose()
+        MOS.Dispose()
 
         LabelCPUTempPerc.Text = VerProgressBarCPUTemp.Value & "°"
 

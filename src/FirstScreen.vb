@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class FirstScreen
 
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FirstScreen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Any failing statement is skipped silently, so an unreadable file or a failing form does
         ' not stop the rest of Load.
@@ -78,7 +78,7 @@ Public Class FirstScreen
         End If
     End Sub
 
-    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxLaunch.Click
+    Private Sub PictureBoxLaunch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxLaunch.Click
 
         On Error Resume Next
         ' Settings are saved here and in the Install handler only, so theme and prompt choices are
@@ -88,7 +88,7 @@ Public Class FirstScreen
         Me.Close()
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxPrompt.CheckedChanged
+    Private Sub CheckBoxPrompt_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxPrompt.CheckedChanged
 
         On Error Resume Next
         ' Unchecking sets Splash back, so the screen keeps showing.
@@ -100,7 +100,7 @@ Public Class FirstScreen
 
     End Sub
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxInstall.Click
+    Private Sub PictureBoxInstall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxInstall.Click
 
 
         On Error Resume Next
@@ -109,7 +109,7 @@ Public Class FirstScreen
         Me.Close()
     End Sub
 
-    Private Sub PictureBox6_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxBlue.MouseEnter
+    Private Sub PictureBoxBlue_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxBlue.MouseEnter
 
         On Error Resume Next
         ' Hovering the blue swatch opens the other colours; they close only after a colour is
@@ -118,13 +118,13 @@ Public Class FirstScreen
 
     End Sub
 
-    Private Sub PictureBox6_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxBlue.MouseLeave
+    Private Sub PictureBoxBlue_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxBlue.MouseLeave
 
         ' Leaving the blue swatch does nothing, so the colour panel stays open.
         On Error Resume Next
     End Sub
 
-    Private Sub PictureBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxOrange.Click
+    Private Sub PictureBoxOrange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxOrange.Click
 
         On Error Resume Next
         ' The pick recolours this and the other forms at once and stores the name; it is written
@@ -143,7 +143,7 @@ Public Class FirstScreen
 
     End Sub
 
-    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxGreen.Click
+    Private Sub PictureBoxGreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxGreen.Click
 
         On Error Resume Next
         Dim Color As New Color
@@ -160,7 +160,7 @@ Public Class FirstScreen
 
     End Sub
 
-    Private Sub PictureBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxRed.Click
+    Private Sub PictureBoxRed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxRed.Click
 
         On Error Resume Next
         Dim Color As New Color
@@ -177,7 +177,7 @@ Public Class FirstScreen
 
     End Sub
 
-    Private Sub PictureBox11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxYellow.Click
+    Private Sub PictureBoxYellow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxYellow.Click
 
         On Error Resume Next
         Dim Color As New Color
@@ -194,7 +194,7 @@ Public Class FirstScreen
 
     End Sub
 
-    Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxBlue.Click
+    Private Sub PictureBoxBlue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxBlue.Click
 
         On Error Resume Next
         Dim Color As New Color
@@ -211,7 +211,7 @@ Public Class FirstScreen
 
     End Sub
 
-    Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxClose.Click
+    Private Sub PictureBoxClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxClose.Click
 
         On Error Resume Next
         ' This path closes without calling Save.

@@ -1,7 +1,7 @@
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxSettings.Click
+    Private Sub PictureBoxSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxSettings.Click
         On Error Resume Next
         Me.Enabled = False
         Settings.Show()

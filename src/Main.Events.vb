@@ -11,7 +11,7 @@ Partial Public Class Main
         LabelServices.Text = errori & " error(s) corrected!"
         MsgBox("Total error(s) corrected: " & errori + ErroriRegistro & ", if set your computer will be restarted automatically.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Correction Done!")
         ' The restart choice is read from the label text, so this string must match the one
-        ' toggled in Label10_Click exactly.
+        ' toggled in LabelFinalRestart_Click exactly.
         If LabelFinalRestart.Text = "YES (click to change)" Then
             Vb.Shell("Shutdown /r /t 0", AppWinStyle.MinimizedFocus)
             Close()
@@ -23,7 +23,7 @@ Partial Public Class Main
         errori = 0
     End Sub
 
-    Private Sub Label10_Click(sender As Object, e As EventArgs) Handles LabelFinalRestart.Click
+    Private Sub LabelFinalRestart_Click(sender As Object, e As EventArgs) Handles LabelFinalRestart.Click
         On Error Resume Next
         If LabelFinalRestart.Text = "YES (click to change)" Then
             LabelFinalRestart.Text = "NO (click to change)"
@@ -32,29 +32,29 @@ Partial Public Class Main
         LabelFinalRestart.Text = "YES (click to change)"
     End Sub
 
-    Private Sub PictureBox5_Click(sender As Object, e As EventArgs) Handles PictureBoxHide.Click
+    Private Sub PictureBoxHide_Click(sender As Object, e As EventArgs) Handles PictureBoxHide.Click
         On Error Resume Next
         WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBoxClose.Click
+    Private Sub PictureBoxClose_Click(sender As Object, e As EventArgs) Handles PictureBoxClose.Click
         On Error Resume Next
         ' Closing only hides the window and leaves the tray icon running; the tray Close item
         ' exits.
         Hide()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles ButtonTest.Click
+    Private Sub ButtonTest_Click(sender As Object, e As EventArgs) Handles ButtonTest.Click
         On Error Resume Next
         Attention.Show()
     End Sub
 
-    Private Sub Label8_Click(sender As Object, e As EventArgs) Handles LabelRegisrtySettings.Click
+    Private Sub LabelRegisrtySettings_Click(sender As Object, e As EventArgs) Handles LabelRegisrtySettings.Click
         On Error Resume Next
         RegistryErrors.Show()
     End Sub
 
-    Private Sub Label9_Click(sender As Object, e As EventArgs) Handles LabelServices.Click
+    Private Sub LabelServices_Click(sender As Object, e As EventArgs) Handles LabelServices.Click
         On Error Resume Next
         RegistryErrors.Show()
     End Sub
@@ -122,7 +122,7 @@ Partial Public Class Main
         LabelCPU2Perc.Text = VerProgressBarCPU2.Value & "%"
     End Sub
 
-    Private Sub NotifyIcon1_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles IconTray.MouseDoubleClick
+    Private Sub IconTray_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles IconTray.MouseDoubleClick
         On Error Resume Next
         Show()
     End Sub
@@ -141,7 +141,7 @@ Partial Public Class Main
         Show()
     End Sub
 
-    Private Sub Label24_Click(sender As Object, e As EventArgs) Handles LabelProcessesInMemory.Click
+    Private Sub LabelProcessesInMemory_Click(sender As Object, e As EventArgs) Handles LabelProcessesInMemory.Click
         On Error Resume Next
         Processes.Show()
         ' The main window stays disabled until something sets Enabled back to True.

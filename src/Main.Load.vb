@@ -32,7 +32,7 @@ Partial Public Class Main
 
         End Try
     End Sub
-    Private Sub Panel1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelUpMove.MouseDown
+    Private Sub PanelUpMove_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelUpMove.MouseDown
         On Error Resume Next
 
         ' Stores the cursor's offset from the form's top-left corner. For example, a form at
@@ -41,7 +41,7 @@ Partial Public Class Main
         Y = System.Windows.Forms.Control.MousePosition.Y - Me.Location.Y
     End Sub
 
-    Private Sub Panel1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelUpMove.MouseMove
+    Private Sub PanelUpMove_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelUpMove.MouseMove
         On Error Resume Next
         ' Only a left-button drag moves the window.
         If e.Button = Windows.Forms.MouseButtons.Left Then
@@ -54,7 +54,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
 
         ' A Theme value that matches none of these names leaves the designer colours on every
@@ -155,7 +155,7 @@ Partial Public Class Main
         On Error Resume Next
         Dim p As New Process
         Dim counter As Int32 = 0
-        ' counter must equal the index of the item just added. That holds because Form1_Load
+        ' counter must equal the index of the item just added. That holds because Main_Load
         ' clears the list before this runs.
         For Each p In Process.GetProcesses(My.Computer.Name)
             ' Reading properties such as StartTime can throw for processes the user cannot open.

@@ -13,14 +13,14 @@ Public Class Settings
     Dim X As Integer
     Dim Y As Integer
 
-    Private Sub Panel1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelMain.MouseDown
+    Private Sub PanelMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelMain.MouseDown
         On Error Resume Next
         X = MousePosition.X - Location.X
 
         Y = MousePosition.Y - Location.Y
     End Sub
 
-    Private Sub Panel1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelMain.MouseMove
+    Private Sub PanelMain_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelMain.MouseMove
         On Error Resume Next
         If e.Button = Windows.Forms.MouseButtons.Left Then
             NewPoint = MousePosition
@@ -69,23 +69,23 @@ Public Class Settings
         End If
     End Sub
 
-    Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxClose.Click
+    Private Sub PictureBoxClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxClose.Click
         On Error Resume Next
         My.Settings.Save()
         Me.Hide()
         Main.Enabled = True
     End Sub
 
-    Private Sub PictureBox6_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxBlue.MouseEnter
+    Private Sub PictureBoxBlue_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxBlue.MouseEnter
         On Error Resume Next
         PanelPictureTheme2.Visible = True
     End Sub
 
-    Private Sub PictureBox6_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxBlue.MouseLeave
+    Private Sub PictureBoxBlue_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxBlue.MouseLeave
         On Error Resume Next
     End Sub
 
-    Private Sub PictureBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxOrange.Click
+    Private Sub PictureBoxOrange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxOrange.Click
         On Error Resume Next
         Dim OrangeColor As New Color
 
@@ -103,7 +103,7 @@ Public Class Settings
         PanelPictureTheme2.Visible = False
     End Sub
 
-    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxGreen.Click
+    Private Sub PictureBoxGreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxGreen.Click
         On Error Resume Next
         Dim GreenColor As New Color
 
@@ -121,7 +121,7 @@ Public Class Settings
         PanelPictureTheme2.Visible = False
     End Sub
 
-    Private Sub PictureBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxrRed.Click
+    Private Sub PictureBoxRed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxrRed.Click
         On Error Resume Next
         Dim RedColor As New Color
 
@@ -139,7 +139,7 @@ Public Class Settings
         PanelPictureTheme2.Visible = False
     End Sub
 
-    Private Sub PictureBox11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxYellow.Click
+    Private Sub PictureBoxYellow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxYellow.Click
         On Error Resume Next
         Dim YellowColor As New Color
 
@@ -157,7 +157,7 @@ Public Class Settings
         PanelPictureTheme2.Visible = False
     End Sub
 
-    Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxBlue.Click
+    Private Sub PictureBoxBlue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxBlue.Click
         On Error Resume Next
         Dim BlueColor As New Color
 
@@ -175,7 +175,7 @@ Public Class Settings
         PanelPictureTheme2.Visible = False
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxInstallPortable.CheckedChanged
+    Private Sub CheckBoxInstallPortable_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxInstallPortable.CheckedChanged
         On Error Resume Next
         If CheckBoxInstallPortable.Checked = True Then
             My.Settings.Splash = "On"
@@ -193,7 +193,7 @@ Public Class Settings
         End If
     End Sub
 
-    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxPromptTemperature.CheckedChanged
+    Private Sub CheckBoxPromptTemperature_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxPromptTemperature.CheckedChanged
         On Error Resume Next
         If CheckBoxPromptTemperature.Checked = True Then
             ComboBoxTemperature.Enabled = True
@@ -202,17 +202,17 @@ Public Class Settings
         End If
     End Sub
 
-    Private Sub PictureBox12_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxUSA.MouseEnter
+    Private Sub PictureBoxUSA_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxUSA.MouseEnter
         On Error Resume Next
         PanelLanguage2.Visible = True
     End Sub
 
-    Private Sub PictureBox13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxITA.Click
+    Private Sub PictureBoxITA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxITA.Click
         On Error Resume Next
         PanelLanguage2.Visible = False
     End Sub
 
-    Private Sub PictureBox14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxGER.Click
+    Private Sub PictureBoxGER_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxGER.Click
         On Error Resume Next
         PanelLanguage2.Visible = False
     End Sub

@@ -58,16 +58,16 @@ Partial Public Class Main
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "SecondLevelDataCache", 0)
         End If
         ' The target here is 0, written as a DWORD like the others in this group.
-        Dim disable8dot98 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem", "NtfsDisable8dot3NameCreation", Nothing)
-        If Not disable8dot98 = "0" Then
+        Dim disable8dot3 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem", "NtfsDisable8dot3NameCreation", Nothing)
+        If Not disable8dot3 = "0" Then
             ErroriRegistro += 1
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem", "NtfsDisable8dot3NameCreation", 0)
         End If
-        Dim enable8 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Dfrg\BootOptimizeFunction", "Enable", Nothing)
+        Dim defrag = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Dfrg\BootOptimizeFunction", "Enable", Nothing)
         ' This target is text, not a number. If the value were stored as a number, converting "Y"
         ' to a number for the comparison would throw, and Resume Next would carry on into the
         ' block, counting and overwriting it.
-        If Not enable8 = "Y" Then
+        If Not defrag = "Y" Then
             ErroriRegistro += 1
             ' A String argument makes SetValue store a REG_SZ value, so this setting stays text.
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Dfrg\BootOptimizeFunction", "Enable", "Y")
@@ -282,8 +282,8 @@ Partial Public Class Main
         End If
         ' Only the path string decides which key is read and written. The local variable name
         ' plays no part in it.
-        Dim rnt = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\cd20xrnt", "Start", Nothing)
-        If Not rnt = "4" Then
+        Dim cd20xrnt = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\cd20xrnt", "Start", Nothing)
+        If Not cd20xrnt = "4" Then
             errori = errori + 1
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\cd20xrnt", "Start", 4)
         End If
@@ -455,14 +455,14 @@ Partial Public Class Main
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\FltMgr", "Start", 0)
         End If
         ' As above, only the key in the path matters, whatever the variable is called.
-        Dim notworking = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Fs_Rec", "Start", Nothing)
-        If Not notworking = "1" Then
+        Dim fsrec = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Fs_Rec", "Start", Nothing)
+        If Not fsrec = "1" Then
             errori = errori + 1
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Fs_Rec", "Start", 1)
         End If
         ' This block reads and writes the Ftdisk key, boot start.
-        Dim notworking1 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Ftdisk", "Start", Nothing)
-        If Not notworking1 = "0" Then
+        Dim ftdisk = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Ftdisk", "Start", Nothing)
+        If Not ftdisk = "0" Then
             errori = errori + 1
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Ftdisk", "Start", 0)
         End If
@@ -672,8 +672,8 @@ Partial Public Class Main
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\mssmbios", "Start", 3)
         End If
         ' This block reads and writes the Mup key, boot start.
-        Dim notworkingprot = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Mup", "Start", Nothing)
-        If Not notworkingprot = "0" Then
+        Dim mup = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Mup", "Start", Nothing)
+        If Not mup = "0" Then
             errori = errori + 1
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Mup", "Start", 0)
         End If
@@ -1364,8 +1364,8 @@ Partial Public Class Main
             ErroriRegistro += 1
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "AutoEndTasks", 1)
         End If
-        Dim shutdkill = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "MenuShowDelay", Nothing)
-        If Not shutdkill = "1" Then
+        Dim menushowdelay = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "MenuShowDelay", Nothing)
+        If Not menushowdelay = "1" Then
             ErroriRegistro += 1
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "MenuShowDelay", 1)
         End If
@@ -1401,13 +1401,13 @@ Partial Public Class Main
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\Session Manager\Memory Management", "Pagingfiles", My.Computer.Info.TotalPhysicalMemory + My.Computer.Info.TotalPhysicalMemory / 2)
             End If
         End If
-        Dim close1 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "WaitToKillAppTimeout", Nothing)
-        If Not close1 = "1000" Then
+        Dim waittokillapp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "WaitToKillAppTimeout", Nothing)
+        If Not waittokillapp = "1000" Then
             ErroriRegistro += 1
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "WaitToKillAppTimeout", 1000)
         End If
-        Dim waitk = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "HungAppTimeout", Nothing)
-        If Not waitk = "1000" Then
+        Dim hungapp = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "HungAppTimeout", Nothing)
+        If Not hungapp = "1000" Then
             ErroriRegistro += 1
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "HungAppTimeout", 1000)
         End If
@@ -1426,8 +1426,8 @@ Partial Public Class Main
             ErroriRegistro += 1
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "ForegroundLockTimeout", 0)
         End If
-        Dim ientals = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Internet Settings", "MigrateProxy", Nothing)
-        If Not ientals = "10" Then
+        Dim migrateproxy = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Internet Settings", "MigrateProxy", Nothing)
+        If Not migrateproxy = "10" Then
             ErroriRegistro += 1
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Internet Settings", "MigrateProxy", 10)
         End If

@@ -40,31 +40,31 @@ Partial Public Class Main
             RegistryErrors.TextBoxInformation.Text = RegistryErrors.TextBoxInformation.Text & vbNewLine & vbNewLine & "Prefetch Parameters: " & vbNewLine & "It doesn't need to be fixed"
         End If
         'System Cache
-        Dim RegistrySystemCache As Object
+        Dim ClearPageFileAtShutdown As Object
         ' This value and the next two come from the same Memory Management key, but each is
         ' read and judged on its own.
-        RegistrySystemCache = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "ClearPageFileAtShutdown", Nothing)
+        ClearPageFileAtShutdown = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "ClearPageFileAtShutdown", Nothing)
         ' Expected 0. A missing value also counts as a deviation.
-        If (RegistrySystemCache = "0") = False Then
+        If (ClearPageFileAtShutdown = "0") = False Then
             ErroriRegistro = ErroriRegistro + 1
             RegistryErrors.TextBoxInformation.Text = RegistryErrors.TextBoxInformation.Text & vbNewLine & vbNewLine & "Memory Management (clear page file at shutdown): " & vbNewLine & "It needs to be fixed"
         Else
             RegistryErrors.TextBoxInformation.Text = RegistryErrors.TextBoxInformation.Text & vbNewLine & vbNewLine & "Memory Management (clear page file at shutdown): " & vbNewLine & "It doesn't need to be fixed"
         End If
 
-        Dim RegistrySystemCache2 As Object
-        RegistrySystemCache2 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "LargeSystemCache", Nothing)
-        If (RegistrySystemCache2 = "0") = False Then
+        Dim LargeSystemCache As Object
+        LargeSystemCache = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "LargeSystemCache", Nothing)
+        If (LargeSystemCache = "0") = False Then
             ErroriRegistro = ErroriRegistro + 1
             RegistryErrors.TextBoxInformation.Text = RegistryErrors.TextBoxInformation.Text & vbNewLine & vbNewLine & "Memory Management (large system cache): " & vbNewLine & "It needs to be fixed"
         Else
             RegistryErrors.TextBoxInformation.Text = RegistryErrors.TextBoxInformation.Text & vbNewLine & vbNewLine & "Memory Management (large system cache): " & vbNewLine & "It doesn't need to be fixed"
         End If
         'Memory Management
-        Dim RegistryMemoryM As Object
-        RegistryMemoryM = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "SecondLevelDataCache", Nothing)
+        Dim SecondLevelDataCache As Object
+        SecondLevelDataCache = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "SecondLevelDataCache", Nothing)
         ' Expected 0. A missing value also counts.
-        If (RegistryMemoryM = "0") = False Then
+        If (SecondLevelDataCache = "0") = False Then
             ErroriRegistro = ErroriRegistro + 1
             RegistryErrors.TextBoxInformation.Text = RegistryErrors.TextBoxInformation.Text & vbNewLine & vbNewLine & "Memory Management (second level data cache): " & vbNewLine & "It needs to be fixed"
         Else
@@ -118,23 +118,23 @@ Partial Public Class Main
         End If
 
         'Auto end of tasks
-        Dim AutoEndTask As Object
+        Dim WaitToKillServiceTimeout As Object
         ' The value is in milliseconds, so 20000 is 20 seconds.
-        AutoEndTask = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control", "WaitToKillServiceTimeout", Nothing)
+        WaitToKillServiceTimeout = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control", "WaitToKillServiceTimeout", Nothing)
         ' A DWORD 20000 matches numerically and the text "20000" matches as a string. Anything
         ' else, including a missing value, is counted.
-        If (AutoEndTask = "20000") = False Then
+        If (WaitToKillServiceTimeout = "20000") = False Then
             ErroriRegistro = ErroriRegistro + 1
             RegistryErrors.TextBoxInformation.Text = RegistryErrors.TextBoxInformation.Text & vbNewLine & vbNewLine & "Wait tokill service timeout: " & vbNewLine & "It needs to be fixed"
         Else
             RegistryErrors.TextBoxInformation.Text = RegistryErrors.TextBoxInformation.Text & vbNewLine & vbNewLine & "Wait tokill service timeout: " & vbNewLine & "It doesn't need to be fixed"
         End If
-        Dim AutoEndTask1 As Object
+        Dim AutoEndTasks As Object
         ' HKEY_CURRENT_USER is the hive of the account the process runs under. An elevated run
         ' under another account checks that account's desktop settings. This holds for every
         ' HKEY_CURRENT_USER read below.
-        AutoEndTask1 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "AutoEndTasks", Nothing)
-        If (AutoEndTask1 = "0") = False Then
+        AutoEndTasks = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "AutoEndTasks", Nothing)
+        If (AutoEndTasks = "0") = False Then
             ErroriRegistro = ErroriRegistro + 1
             RegistryErrors.TextBoxInformation.Text = RegistryErrors.TextBoxInformation.Text & vbNewLine & vbNewLine & "Auto end tasks: " & vbNewLine & "It needs to be fixed"
         Else
@@ -212,12 +212,12 @@ Partial Public Class Main
 
 
         'Abiosdsk
-        Dim FlpyRegistru As Object
+        Dim Abiosdsk As Object
         ' Every service check reads Start under HKLM\SYSTEM\CurrentControlSet\Services\
         ' followed by the service key name. When a service is not installed its key is
         ' missing, GetValue returns Nothing, and the service counts as a deviation.
-        FlpyRegistru = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Abiosdsk", "Start", Nothing)
-        If (FlpyRegistru = "4") = False Then
+        Abiosdsk = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Abiosdsk", "Start", Nothing)
+        If (Abiosdsk = "4") = False Then
             ' Service mismatches go to errori, which is kept apart from the registry count
             ' shown in the label.
             errori = errori + 1
@@ -227,34 +227,34 @@ Partial Public Class Main
         End If
 
         'abp480n5
-        Dim FdcRegistru As Object
-        FdcRegistru = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\abp480n5", "Start", Nothing)
+        Dim abp480n5 As Object
+        abp480n5 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\abp480n5", "Start", Nothing)
         ' This check only counts; it writes nothing to the log either way. Most service checks
         ' below work the same way, and only a few write log lines.
-        If (FdcRegistru = "4") = False Then
+        If (abp480n5 = "4") = False Then
             errori = errori + 1
         End If
 
         'ACPI
-        Dim SerialRegistru As Object
-        SerialRegistru = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\ACPI", "Start", Nothing)
+        Dim ACPI As Object
+        ACPI = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\ACPI", "Start", Nothing)
         ' Expected 0, boot start.
-        If (SerialRegistru = "0") = False Then
+        If (ACPI = "0") = False Then
             errori = errori + 1
         End If
 
         'ACPIEC
-        Dim ParallelRegistru As Object
-        ParallelRegistru = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\ACPIEC", "Start", Nothing)
+        Dim ACPIEC As Object
+        ACPIEC = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\ACPIEC", "Start", Nothing)
         ' Expected 4, disabled.
-        If (ParallelRegistru = "4") = False Then
+        If (ACPIEC = "4") = False Then
             errori = errori + 1
         End If
 
         'adpu160m
-        Dim AcpiR As Object
-        AcpiR = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\adpu160m", "Start", Nothing)
-        If (AcpiR = "4") = False Then
+        Dim adpu160m As Object
+        adpu160m = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\adpu160m", "Start", Nothing)
+        If (adpu160m = "4") = False Then
             errori = errori + 1
         End If
 

@@ -63,8 +63,8 @@ Partial Public Class Main
             ErroriRegistro += 1
         End If
 
-        Dim valShutdKill As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "MenuShowDelay", Nothing) 'Default value is 400. Different values can slowdown or speed up your windows XP.
-        If valShutdKill = "1" = False Then
+        Dim valMenuShowDelay As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "MenuShowDelay", Nothing) 'Default value is 400. Different values can slowdown or speed up your windows XP.
+        If valMenuShowDelay = "1" = False Then
             ErroriRegistro += 1
         End If
 
@@ -109,15 +109,15 @@ Partial Public Class Main
             End If
         End If
 
-        Dim valClose1 As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "WaitToKillAppTimeout", Nothing)
+        Dim valWaitToKillApp As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "WaitToKillAppTimeout", Nothing)
         ' The stored value must be the exact text "1000". A different spelling of the same number,
         ' such as "01000", counts as a mismatch.
-        If valClose1 = "1000" = False Then 'This key is used to specify how long Windows waits, after you log off, before terminating all the applications that remain open.
+        If valWaitToKillApp = "1000" = False Then 'This key is used to specify how long Windows waits, after you log off, before terminating all the applications that remain open.
             ErroriRegistro += 1
         End If
 
-        Dim valWaitk As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "HungAppTimeout", Nothing)
-        If valWaitk = "1000" = False Then 'This key is used to specify how long Windows waits before prompting you to force a hung application to terminate.
+        Dim valHungApp As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "HungAppTimeout", Nothing)
+        If valHungApp = "1000" = False Then 'This key is used to specify how long Windows waits before prompting you to force a hung application to terminate.
             ErroriRegistro += 1
         End If
 
@@ -136,8 +136,8 @@ Partial Public Class Main
             ErroriRegistro += 1
         End If
 
-        Dim ientals As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Internet Settings", "MigrateProxy", Nothing)
-        If ientals = "10" = False Then
+        Dim valMigrateProxy As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Internet Settings", "MigrateProxy", Nothing)
+        If valMigrateProxy = "10" = False Then
             ErroriRegistro += 1
         End If
 

@@ -5,7 +5,7 @@ Partial Public Class Main
         On Error Resume Next
         ' Both counts pick the button, so registry errors alone still give "Repair".
         If errori + ErroriRegistro = 0 Then
-            LabelServices.Text = CStr(errori + ErroriRegistro) & " error(s) found!"
+            LabelServices.Text = errori + ErroriRegistro & " error(s) found!"
             MsgBox("Total error(s) found: " & errori, MsgBoxStyle.Information, "Correction Done!")
             ButtonMain.Text = "Close"
         Else

@@ -96,7 +96,7 @@ Partial Public Class Main
             ' The thermal zone reports tenths of a kelvin, so subtracting 2732 and dividing by 10
             ' gives degrees Celsius. For example, 3082 becomes 35.0.
             CurrentTemp = ((CurrentTemp - 2732) / 10)
-            VerProgressBarCPUTemp.Value = CurrentTemp.ToString()
+            VerProgressBarCPUTemp.Value = CurrentTemp
         Next
         MOC.Dispose()
         MOS.Dispose()

@@ -22,10 +22,10 @@ Partial Public Class Main
                 SetProcessWorkingSetSize(System.Diagnostics.Process.GetCurrentProcess.Handle, -1, -1)
                 ' Only processes whose name matches this literal exactly are trimmed. An exception
                 ' on any handle jumps to the empty Catch, so the remaining processes are skipped.
-                Dim allProcceses As Process() = System.Diagnostics.Process.GetProcessesByName("ApplicationName")
-                Dim proccessPack As Process
-                For Each proccessPack In allProcceses
-                    SetProcessWorkingSetSize(proccessPack.Handle, -1, -1)
+                Dim allProcesses As Process() = System.Diagnostics.Process.GetProcessesByName("ApplicationName")
+                Dim eachProcess As Process
+                For Each eachProcess In allProcesses
+                    SetProcessWorkingSetSize(eachProcess.Handle, -1, -1)
                 Next
             End If
         Catch ex As Exception
@@ -153,7 +153,7 @@ Partial Public Class Main
     End Sub
     Private Sub ProcessesSub()
         On Error Resume Next
-        Dim p As New Process
+        Dim p As Process
         Dim counter As Int32 = 0
         ' counter must equal the index of the item just added. That holds because Main_Load
         ' clears the list before this runs.

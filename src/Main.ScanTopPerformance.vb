@@ -145,7 +145,7 @@ Partial Public Class Main
         ' The label is set before any service check runs. The number shown therefore covers only
         ' the performance settings above and never includes the service mismatches counted in
         ' errori.
-        LabelRegisrtySettings.Text = CStr(ErroriRegistro) & " error(s) found!"
+        LabelRegisrtySettings.Text = ErroriRegistro & " error(s) found!"
 
         ' From here on each check reads a service's Start value. 2 means automatic, 3 means manual
         ' (started on demand) and 4 means disabled. A service that is not installed has no key, so

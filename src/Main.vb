@@ -2,7 +2,6 @@ Imports Microsoft.Win32
 Imports System.Management
 Imports System.Diagnostics
 Imports System.Security
-Imports FixMe__1._0._0._0.Modules
 Imports System.Runtime.InteropServices
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _

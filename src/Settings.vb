@@ -5,7 +5,7 @@ Public Class Settings
     'Dim
     Dim request As HttpWebRequest
     Dim response As HttpWebResponse
-    Dim ls As StreamReader
+    Dim reader As StreamReader
     Dim version As String
 
     'Panel
@@ -44,9 +44,9 @@ Public Class Settings
             MsgBox(Err.Description, MsgBoxStyle.Critical, "Update check failed!")
             Exit Sub
         End If
-        ls = New StreamReader(response.GetResponseStream)
-        version = ls.ReadToEnd
-        ls.Close()
+        reader = New StreamReader(response.GetResponseStream)
+        version = reader.ReadToEnd
+        reader.Close()
         If version.Contains(LabelVersion.Text) = False Then
             MsgBox("A new version is available, FixMe! will download it automatically on your desktop!", MsgBoxStyle.Information, "New version available!")
             My.Computer.Network.DownloadFile _
